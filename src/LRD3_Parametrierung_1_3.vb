@@ -138,6 +138,8 @@ Public Class LRD3_Parametrierung_1_3
             ' The device sends the 4 mA distance first and the 20 mA distance second. If the first
             ' is larger, the range is inverted and RadioButton2 is chosen. Equal values also take
             ' the inverted branch.
+            ' Max goes to its top first, so that no new Min can reach the old Max and be rejected.
+            Max.Value = Max.Maximum
             If Val(Para_Satz2) < Val(Para_Satz1) Then       ' Auswerten
                 RadioButton1.Checked = True
                 RadioButton2.Checked = False
