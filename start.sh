@@ -8,7 +8,7 @@ dotnet build stubs/LRD3Device --nologo -v q
 . stubs/link.sh
 mono stubs/LRD3Device/bin/Debug/net48/LRD3Device.exe "$LRD3_DEVICE_PORT" "$@" &
 DEVICE=$!
-trap 'kill $DEVICE $LINK' EXIT
+trap 'kill $DEVICE $LINK; wait || true' EXIT
 export LANG=de_DE.UTF-8
 if [ -n "$DISPLAY" ]; then
     mono src/bin/Debug/net48/LRD3Parametrierung13.exe

@@ -7,6 +7,6 @@ export LRD3_DEVICE_PORT=/tmp/lrd3-device
 rm -f /dev/ttyACM0 "$LRD3_DEVICE_PORT"
 socat PTY,link=/dev/ttyACM0,rawer PTY,link="$LRD3_DEVICE_PORT",rawer &
 LINK=$!
-trap 'kill $LINK' EXIT
+trap 'kill $LINK; wait $LINK || true' EXIT
 while [ ! -e /dev/ttyACM0 ] || [ ! -e "$LRD3_DEVICE_PORT" ]; do sleep 0.1; done
 export LD_PRELOAD="$here/ptyserial.so"
