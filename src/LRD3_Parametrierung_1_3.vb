@@ -74,8 +74,9 @@ Public Class LRD3_Parametrierung_1_3
 #Region "Open Comport Programm"
     Private Sub OpenComPort()
         Try
-            ' An already open port is left as it is, so a repeated call changes nothing.
-            If Not myComPort.IsOpen Then
+            ' An already open port is left as it is, so a repeated call changes nothing. With no
+            ' port in the list there is none to open.
+            If Not myComPort.IsOpen AndAlso cmbPorts.SelectedItem IsNot Nothing Then
                 myComPort.PortName = cmbPorts.SelectedItem.ToString
                 myComPort.Parity = Parity.None
                 myComPort.DataBits = 8
@@ -220,22 +221,23 @@ Public Class LRD3_Parametrierung_1_3
 
             Try
                 ' The first line sent is always the distance for 4 mA. This mirrors the order in
-                ' which Button1_Click reads the range back.
+                ' which Button1_Click reads the range back. Before each line the one before it is
+                ' let go out in full, as it is still sent at 9600 baud.
                 If RadioButton1.Checked = True Then
-                    myComPort.DiscardOutBuffer()
+                    myComPort.BaseStream.Flush()
                     myComPort.WriteLine(Min.Value)      ' Parametersatz Min zum LRD senden
 
-                    myComPort.DiscardOutBuffer()
+                    myComPort.BaseStream.Flush()
                     myComPort.WriteLine(Max.Value) ' Parametersatz Max zum LRD senden
                 Else
-                    myComPort.DiscardOutBuffer()
+                    myComPort.BaseStream.Flush()
                     myComPort.WriteLine(Max.Value)      ' Parametersatz Max zum LRD senden
 
-                    myComPort.DiscardOutBuffer()
+                    myComPort.BaseStream.Flush()
                     myComPort.WriteLine(Min.Value) ' Parametersatz Min zum LRD senden
                 End If
 
-                myComPort.DiscardOutBuffer()
+                myComPort.BaseStream.Flush()
                 If Fail.SelectedIndex = 0 Then
                     myComPort.WriteLine("3.5") ' Parametersatz Fail Save zum LRD senden
                 End If
@@ -249,10 +251,10 @@ Public Class LRD3_Parametrierung_1_3
                     myComPort.WriteLine("25") ' Parametersatz Fail Save zum LRD senden
                 End If
 
-                myComPort.DiscardOutBuffer()
+                myComPort.BaseStream.Flush()
                 myComPort.WriteLine(Median_Parameter.Value) ' Parametersatz Median zum LRD senden
 
-                myComPort.DiscardOutBuffer()
+                myComPort.BaseStream.Flush()
                 If Offset.SelectedIndex = 0 Then
                     myComPort.WriteLine("10")
                 End If
@@ -263,12 +265,12 @@ Public Class LRD3_Parametrierung_1_3
                     myComPort.WriteLine("22")
                 End If
 
-                myComPort.DiscardOutBuffer()
+                myComPort.BaseStream.Flush()
                 ' CStr follows the current culture, so a comma decimal is turned back into the
                 ' point the device sends.
                 myComPort.WriteLine(Replace(CStr(Kleiner_Min.Value), ",", ".")) ' Parametersatz Kleiner Min zum LRD senden
 
-                myComPort.DiscardOutBuffer()
+                myComPort.BaseStream.Flush()
                 myComPort.WriteLine(Replace(CStr(Groesser_Max.Value), ",", ".")) ' Parametersatz Größer Max zum LRD senden
 
                 ' Drops any pending input so the next line read is the status reply to the values
@@ -294,7 +296,8 @@ Public Class LRD3_Parametrierung_1_3
                 Groesser_Max.Enabled = False
 
                 MsgBox("Um Ausgabewerte zu erhalten bitte den Digitaleingang, Leitung Nr.: 3 auf +24V/DC legen")
-                ' Blocks here in the read loop until Beenden is set or a timeout is cancelled.
+                ' Blocks here in the read loop until Beenden is set, a timeout is cancelled or the
+                ' port fails.
                 Ausgabe()
 
             Catch ex As TimeoutException
@@ -442,12 +445,13 @@ Public Class LRD3_Parametrierung_1_3
         Tab = 0
         Beenden = False
         Weiteres_Gerät.Select()
+        ' Drops only what came in before the output started, not the readings that follow.
+        myComPort.DiscardInBuffer()
 
         While Not Beenden
             Exit_.Select()
             While Not Beenden
                 Try
-                    myComPort.DiscardInBuffer()
                     Ausgabe_ = myComPort.ReadLine()
                     ' A line beginning with "@" is shown with the selected fail-safe current. With
                     ' LAST the previous current is repeated, which is 0 before any valid reading.
@@ -518,7 +522,9 @@ Public Class LRD3_Parametrierung_1_3
                     System.Windows.Forms.Application.DoEvents()     'Ermöglicht das Beenden da die Do While Schleife aufgebrochen wird
 
                 Catch ex As IO.IOException      'Abfangen von Fehlern
+                    ' A port that fails or is closed fails again at once: Ausgabe is left.
                     MessageBox.Show(ex.Message)
+                    Exit Sub
                 Catch ex As TimeoutException    'Abfangen von Fehlern
                     ' Retry keeps the loop running. Cancel leaves Ausgabe.
                     Dim result As DialogResult = MessageBox.Show(ex.Message, "Wiederholen oder Abbrechen", MessageBoxButtons.RetryCancel)
@@ -528,8 +534,10 @@ Public Class LRD3_Parametrierung_1_3
                     End If
                 Catch ex As InvalidOperationException   'Abfangen von Fehlern
                     MessageBox.Show(ex.Message)
+                    Exit Sub
                 Catch ex As UnauthorizedAccessException 'Abfangen von Fehlern
                     MessageBox.Show(ex.Message)
+                    Exit Sub
                 End Try
             End While
         End While

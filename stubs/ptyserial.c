@@ -1,14 +1,12 @@
 /* Part of the serial link in stubs/ (link.sh): a library preloaded into Mono (LD_PRELOAD) so that
  * SerialPort can use a pseudo-terminal where there is no COM port. A pty refuses the modem-line
  * ioctls TIOCMGET and TIOCMSET with ENOTTY, and Mono 6.8 then cannot open it: they are answered
- * with success, no line set. tcflush(fd, TCOFLUSH) on a pty throws away what the other end has not
- * read yet, where a serial write on Windows has completed: it waits for it with tcdrain instead. */
+ * with success, no line set. */
 #define _GNU_SOURCE
 #include <dlfcn.h>
 #include <errno.h>
 #include <stdarg.h>
 #include <sys/ioctl.h>
-#include <termios.h>
 
 int ioctl(int fd, unsigned long request, ...)
 {
@@ -28,12 +26,3 @@ int ioctl(int fd, unsigned long request, ...)
     return result;
 }
 
-int tcflush(int fd, int queue_selector)
-{
-    static int (*real_tcflush)(int, int);
-    if (queue_selector == TCOFLUSH)
-        return tcdrain(fd);
-    if (!real_tcflush)
-        real_tcflush = (int (*)(int, int))dlsym(RTLD_NEXT, "tcflush");
-    return real_tcflush(fd, queue_selector);
-}

@@ -62,8 +62,9 @@ Public Class FormTests
         Script.Wait()
     End Sub
 
-    ' Presses Send; the device answers Status and then sends Readings, one at a time, until as many
-    ' lines stand in Messwert and Finish is pressed. Returns the seven lines that the form sent.
+    ' Presses Send; the device answers Status and then streams Readings, one right after the other,
+    ' until as many lines stand in Messwert and Finish is pressed. Returns the seven lines that the
+    ' form sent.
     Private Function Send(ByVal Status As String, ByVal Finish As Button, ByVal ParamArray Readings() As String) As String()
         Dim Sent(6) As String
         Dim Script As Task = Task.Run(Sub()
@@ -74,8 +75,8 @@ Public Class FormTests
                                           While Not Shown("Um Ausgabewerte zu erhalten bitte den Digitaleingang, Leitung Nr.: 3 auf +24V/DC legen")
                                               Thread.Sleep(50)
                                           End While
+                                          Thread.Sleep(400)
                                           For Each Reading As String In Readings
-                                              Thread.Sleep(400)
                                               Device.WriteLine(Reading)
                                           Next
                                       End Sub)
@@ -297,6 +298,23 @@ Public Class FormTests
         Handshake(Form.Button3, "@OK")
         Send("@OK", Form.Weiteres_Gerät)
         Assert.Equal("Wiederholen oder Abbrechen", Captions.Last())
+    End Sub
+
+    <Fact>
+    Public Sub Output_ends_when_the_port_is_closed_under_it()
+        Handshake(Form.Button3, "@OK")
+        ' The port is closed while the readings come in. Should the output go on, Weiteres_Gerät ends
+        ' it after a second.
+        Dim Later As New Windows.Forms.Timer With {.Interval = 1000}
+        AddHandler Later.Tick, Sub() Form.Weiteres_Gerät.PerformClick()
+        Dim Unplug As New Button
+        AddHandler Unplug.Click, Sub()
+                                     Form.CloseComPort()
+                                     Later.Start()
+                                 End Sub
+        Send("@OK", Unplug, "2025")
+        Later.Stop()
+        Assert.Equal(2, Texts.Count)
     End Sub
 
     <Fact>
