@@ -64,7 +64,6 @@ Public Class LRD3_Parametrierung_1_3
     End Sub
 #Region "Inizialize Form"
     Public Sub InitializeForm()
-        Dim myArray(0 To 9) As Integer
         Dim Port_Names As String() = SerialPort.GetPortNames()  ' Abfragen der vorhandenen Ports
         Array.Sort(Port_Names)                                  ' Sortieren der Ports
         cmbPorts.DataSource = Port_Names
@@ -205,9 +204,7 @@ Public Class LRD3_Parametrierung_1_3
 
 #Region "Sende Werte an LRD"
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click ' Sendet Werte nach LRD zum Programmierung
-        Dim Para_Satz3 As String
         Dim Para_Satz4 As String                    ' Hilfsvariable 
-        Para_Satz3 = "@OK"
         ' Second guard besides the ValueChanged checks. Equal values would make the resolution a
         ' division by zero.
         If Min.Value = Max.Value Then
@@ -278,7 +275,7 @@ Public Class LRD3_Parametrierung_1_3
                 myComPort.DiscardInBuffer()
                 Para_Satz4 = myComPort.ReadLine()       'Empfangen Statusmeldung
                 ' Exact, case-sensitive match with "@OK" is required for "Werte gespeichert".
-                If String.Compare(Para_Satz3, Para_Satz4) = 0 Then
+                If String.Compare("@OK", Para_Satz4) = 0 Then
                     Label6.ForeColor = Color.Green
                     Label6.Text = "Werte gespeichert"
                 Else
@@ -436,7 +433,6 @@ Public Class LRD3_Parametrierung_1_3
 
 #Region "Ausgabe Werte"
     Private Sub Ausgabe()
-        Dim buttons As MessageBoxButtons = MessageBoxButtons.OKCancel
         Dim Tab As Integer
         Dim Ausgabe_ As String
         Dim Output As Double
